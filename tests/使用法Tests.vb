@@ -14,7 +14,7 @@ Public Class 使用法Tests
     End Function
 
     <Fact>
-    Public Sub OpeningPlacesTheWindowAndDrawsTitleAndAllNotes()
+    Public Sub OpeningPlacesTheWindowAndDrawsTitleAndLastNote()
         Using f As New PELDEBEX.使用法()
             f.Show()
             Dim pic = CType(f.Controls("Pic1"), PictureBox)
