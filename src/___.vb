@@ -11,8 +11,9 @@ Public Class 使用法
         ' Location is only honored when StartPosition is Manual, so this must precede it.
         StartPosition = FormStartPosition.Manual
         Location = New Point(100, 50)
-        ' The window is the 800 x 450 picture plus 120 and 70 pixels.
-        Me.Width = 800 + 120
+        ' The window is the 800 x 450 picture plus 70 pixels high, and as wide as the picture's left
+        ' edge, the picture and 40 pixels for the right margin and frame.
+        Me.Width = Pic1.Left + 800 + 40
         Me.Height = 450 + 70
         Pic1.Width = 800
         Pic1.Height = 450

@@ -20,12 +20,23 @@ Public Class 使用法Tests
             Dim pic = CType(f.Controls("Pic1"), PictureBox)
             Assert.Equal(FormStartPosition.Manual, f.StartPosition)
             Assert.Equal(New Point(100, 50), f.Location)
-            Assert.Equal(New Size(920, 520), f.Size)
             Assert.Equal(New Size(800, 450), pic.Size)
+            Assert.Equal(New Size(pic.Left + 800 + 40, 520), f.Size)
             Dim bm = CType(pic.Image, Bitmap)
             Assert.Equal(New Size(800, 450), bm.Size)
             Assert.True(HasDarkPixel(bm, 5, 20), "title row is empty")
             Assert.True(HasDarkPixel(bm, 410, 425), "note 16's row is empty")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PictureFitsTheWindowAtTheFontItWasLaidOutFor()
+        Using f As New PELDEBEX.使用法()
+            ' Undo the scaling to this machine's smaller default font: lay it out as designed (10 x 18).
+            f.Scale(New SizeF(10 / f.CurrentAutoScaleDimensions.Width, 18 / f.CurrentAutoScaleDimensions.Height))
+            f.Show()
+            Dim pic = f.Controls("Pic1")
+            Assert.True(pic.Right <= f.ClientSize.Width, "the picture's right part is cut off")
         End Using
     End Sub
 
